@@ -1,0 +1,183 @@
+Imports System.Math
+
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Public Class Main
+    Inherits System.Windows.Forms.Form
+
+    ''' <summary>
+    ''' Every control field below is Nothing until InitializeComponent assigns it, so any setup code
+    ''' that touches a control has to come after this call, never before it.
+    ''' </summary>
+    Public Sub New()
+        InitializeComponent()
+    End Sub
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            ' When disposing is False the call comes from the finalizer, and other managed objects
+            ' must not be touched, so the container is released only on an explicit Dispose. The
+            ' container can also be Nothing when no component was ever added to it.
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            ' Placed in Finally so the base form still releases its window handle and child
+            ' controls even if disposing the container throws.
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    Friend WithEvents Label27 As System.Windows.Forms.Label
+    Friend WithEvents txtgeocylradius2 As System.Windows.Forms.TextBox
+    Friend WithEvents txtgeocylheight2 As System.Windows.Forms.TextBox
+    Friend WithEvents Label28 As System.Windows.Forms.Label
+    Friend WithEvents LicenseToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ExtrasToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ProbabilityToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CointFlipToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CodeplexToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ZallevikToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+
+#Region " Var's "
+    ' Proportion's
+    Dim prpnumbotright As String
+    ''' <summary>
+    ''' Working values are held as text rather than numbers, so a blank or non-numeric entry is
+    ''' carried as it was typed. Fields that have never been assigned are Nothing, not an empty
+    ''' string.
+    ''' </summary>
+    Dim prpnumbotleft As String
+    Dim prpnumtopright As String
+    Dim prpnumtopleft As String
+    Dim prpanswer As String
+    ''' <summary>
+    ''' One solver object is created with the form and reused for every solve on this tab, so any
+    ''' state it keeps carries over between solves.
+    ''' </summary>
+    Dim objprop As New proportion
+    ' Fractions
+    Dim frcnumbotleft As String
+    Dim frcnumbotright As String
+    Dim frcnumtopleft As String
+    Dim frcnumtopright As String
+    Dim frcoperation As String
+    Dim frcanswer As String
+    ''' <summary>
+    ''' Same single-instance rule as the proportion solver: it lives as long as the form.
+    ''' </summary>
+    Dim objfrac As New Fractions
+    ' Percent
+    Dim prcmethonenumbone As String
+    Dim prcmethonenumbtwo As String
+    Dim prcmethtwonumbone As String
+    Dim prcmethtwonumbtwo As String
+    Dim prcanswer As String
+    Dim objprc As New Percent
+    ''' <summary>
+    ''' Unlike the text fields this is an Integer, so before anything assigns it, it reads as 0
+    ''' rather than Nothing.
+    ''' </summary>
+    Dim prcmeth As Integer
+    ' Pythagorean theorem
+    Dim pythvara As String
+    Dim pythvarb As String
+    Dim pythvarc As String
+    Dim pythvara2 As String
+    Dim pythvarb2 As String
+    Dim pythvarc2 As String
+    Dim pythanswer As String
+    ''' <summary>
+    ''' Created once with the form and shared by every solve on this tab.
+    ''' </summary>
+    Dim objpyt As New Pythagoreantheorem
+    ' Geometry
+    Dim objgeo As New geometry
+    Dim georecperwidth As String
+    Dim georecperlength As String
+    Dim georecarelength As String
+    Dim georecarewidth As String
+    Dim geocylradius As String
+    Dim geocylheight As String
+    Dim geocneheight As String
+    Dim geocneradius As String
+    Dim geopyrbaselength As String
+    Dim geopyrbaseheight As String
+    Dim geopyrheight As String
+    ''' <summary>
+    ''' Each shape keeps its own mode string next to its own answer, so switching between shapes
+    ''' does not overwrite another shape's last result.
+    ''' </summary>
+    Dim geopyrmode As String
+    Dim georecmode As String
+    Dim geocylmode As String
+    Dim geocnemode As String
+    Dim geoprimode As String
+    Dim geoprianswer As String
+    Dim geocneanswer As String
+    Dim georecanswer As String
+    Dim geopyranswer As String
+    Dim geocylanswer As String
+#End Region
+#Region " Memory Variables "
+    ''' <summary>
+    ''' Each working field above has a copy here with an m prefix and the same type. A new working
+    ''' value needs a matching field here, or it has nowhere to be stored and recalled.
+    ''' </summary>
+    Dim mprpnumbotright As String
+    Dim mprpnumbotleft As String
+    Dim mprpnumtopright As String
+    Dim mprpnumtopleft As String
+    Dim mprpanswer As String
+    Dim mfrcnumbotleft As String
+    Dim mfrcnumbotright As String
+    Dim mfrcnumtopleft As String
+    Dim mfrcnumtopright As String
+    Dim mfrcoperation As String
+    Dim mfrcanswer As String
+    Dim mprcmethonenumbone As String
+    Dim mprcmethonenumbtwo As String
+    Dim mprcmethtwonumbone As String
+    Dim mprcmethtwonumbtwo As String
+    Dim mprcanswer As String
+    ''' <summary>
+    ''' Kept as an Integer to match prcmeth, so a recall done before any store gives 0, while the
+    ''' text copies give Nothing.
+    ''' </summary>
+    Dim mprcmeth As Integer
+    ' Pythagorean theorem
+    Dim mpythvara As String
+    Dim mpythvarb As String
+    Dim mpythvarc As String
+    Dim mpythvara2 As String
+    Dim mpythvarb2 As String
+    Dim mpythvarc2 As String
+    Dim mpythanswer As String
+    ' Geometry
+    Dim mgeorecperwidth As String
+    Dim mgeorecperlength As String
+    Dim mgeorecarelength As String
+    Dim mgeorecarewidth As String
+    Dim mgeocylradius As String
+    Dim mgeocylheight As String
+    Dim mgeocneheight As String
+    Dim mgeocneradius As String
+    Dim mgeopyrbaselength As String
+    Dim mgeopyrbaseheight As String
+    Dim mgeopyrheight As String
+    Dim mgeopyrmode As String
+    Dim mgeorecmode As String
+    Dim mgeocylmode As String
+    Dim mgeocnemode As String
+    Dim mgeoprimode As String
+    Dim mgeoprianswer As String
+    Dim mgeocneanswer As String
+    Dim mgeorecanswer As String
+    Dim mgeopyranswer As String
+    Dim mgeocylanswer As String
+#End Region
+End Class
