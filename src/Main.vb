@@ -180,4 +180,184 @@ Partial Public Class Main
     Dim mgeopyranswer As String
     Dim mgeocylanswer As String
 #End Region
+
+    ' Proportion: the toolbar marks a box as the unknown "a".
+    Private Sub prpbtnvartopleft_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles prpbtnvartopleft.Click
+        prptxttopleft.Text = "a"
+    End Sub
+
+    Private Sub prpbtnvartopright_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles prpbtnvartopright.Click
+        prptxttopright.Text = "a"
+    End Sub
+
+    Private Sub prpbtnvarbotleft_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles prpbtnvarbotleft.Click
+        prptxtbotleft.Text = "a"
+    End Sub
+
+    Private Sub prpbtnvarbotright_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles prpbtnvarbotright.Click
+        prptxtbotright.Text = "a"
+    End Sub
+
+    Private Sub ToolStripButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton1.Click
+        prptxttopleft.Text = ""
+        prptxttopright.Text = ""
+        prptxtbotleft.Text = ""
+        prptxtbotright.Text = ""
+        prptxtanswer.Text = "Answer"
+    End Sub
+
+    Private Sub prpbtnsolve_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles prpbtnsolve.Click
+        prpnumtopleft = prptxttopleft.Text
+        prpnumtopright = prptxttopright.Text
+        prpnumbotleft = prptxtbotleft.Text
+        prpnumbotright = prptxtbotright.Text
+        prpanswer = objprop.a(prpnumtopleft, prpnumtopright, prpnumbotleft, prpnumbotright)
+        prptxtanswer.Text = prpanswer
+    End Sub
+
+    ' Fractions: the toolbar picks the operation.
+    Private Sub frcbtnadd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles frcbtnadd.Click
+        frccmbobxop.Text = "+"
+    End Sub
+
+    Private Sub frcbtndivide_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles frcbtndivide.Click
+        frccmbobxop.Text = "/"
+    End Sub
+
+    Private Sub frcbtnsubtract_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles frcbtnsubtract.Click
+        frccmbobxop.Text = "-"
+    End Sub
+
+    Private Sub frcbtnmultiply_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles frcbtnmultiply.Click
+        frccmbobxop.Text = "x"
+    End Sub
+
+    Private Sub ToolStripButton2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton2.Click
+        frctxttopleft.Text = ""
+        frctxttopright.Text = ""
+        frctxtbotleft.Text = ""
+        frctxtbotright.Text = ""
+        frctxtanswer.Text = "Answer"
+    End Sub
+
+    Private Sub frcbtnsolve_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles frcbtnsolve.Click
+        frcnumtopleft = frctxttopleft.Text
+        frcnumtopright = frctxttopright.Text
+        frcnumbotleft = frctxtbotleft.Text
+        frcnumbotright = frctxtbotright.Text
+        frcoperation = frccmbobxop.Text
+        frcanswer = objfrac.fraction(frcnumbotleft, frcnumbotright, frcnumtopleft, frcnumtopright, frcoperation)
+        frctxtanswer.Text = frcanswer
+    End Sub
+
+    ' Percents: method 1 is "... is what % of ...", method 2 is "What is ... % of ...".
+    Private Sub prcbtnsolveone_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles prcbtnsolveone.Click
+        prcmethonenumbone = prctxtmethonenumbone.Text
+        prcmethonenumbtwo = prctxtmethonebumbtwo.Text
+        prcmeth = 1
+        prcsolve()
+    End Sub
+
+    Private Sub prcbtnsolvetwo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles prcbtnsolvetwo.Click
+        prcmethtwonumbone = prctxtmethtwonumbone.Text
+        prcmethtwonumbtwo = prctxtmethtwonumbtwo.Text
+        prcmeth = 2
+        prcsolve()
+    End Sub
+
+    Private Sub prcsolve()
+        prcanswer = objprc.percent(prcmethonenumbone, prcmethonenumbtwo, prcmethtwonumbone, prcmethtwonumbtwo, prcmeth)
+        prctxtanswer.Text = prcanswer
+    End Sub
+
+    Private Sub prcbtnclear_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles prcbtnclear.Click
+        prctxtmethonenumbone.Text = ""
+        prctxtmethonebumbtwo.Text = ""
+        prctxtmethtwonumbone.Text = ""
+        prctxtmethtwonumbtwo.Text = ""
+        prctxtanswer.Text = "Answer"
+    End Sub
+
+    ' Pythagorean theorem: "x" marks the unknown side.
+    Private Sub ptybtnsolve_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ptybtnsolve.Click
+        pythvara = pyttxta.Text
+        pythvarb = pyttxtb.Text
+        pythvarc = pyttxtc.Text
+        pythvara2 = pyttxta2.Text
+        pythvarb2 = pyttxtb2.Text
+        pythvarc2 = pyttxtc2.Text
+        pythanswer = objpyt.Pythagoras(pythvara, pythvarb, pythvarc, pythvara2, pythvarb2, pythvarc2)
+        pyttxtanswer.Text = pythanswer
+    End Sub
+
+    Private Sub pytbtnclear_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pytbtnclear.Click
+        pyttxta.Text = ""
+        pyttxtb.Text = ""
+        pyttxtc.Text = ""
+        pyttxta2.Text = ""
+        pyttxtb2.Text = ""
+        pyttxtc2.Text = ""
+        pyttxtanswer.Text = "Answer"
+    End Sub
+
+    ' Geometry: a ticked box picks the mode of its shape and lets it be solved.
+    Private Sub btngeocnesolve_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btngeocnesolve.Click
+        geocneheight = txtgeocneheight.Text
+        geocneradius = txtgeocneradius.Text
+        geocneanswer = objgeo.cone(geocneheight, geocneradius)
+        txtgeocneanswer.Text = geocneanswer
+    End Sub
+
+    Private Sub chbgeocylare_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chbgeocylare.CheckedChanged
+        If chbgeocylare.Checked Then
+            geocylmode = "area"
+            chbgeocylvol.Checked = False
+        End If
+        btngeocylsolve.Enabled = chbgeocylare.Checked Or chbgeocylvol.Checked
+    End Sub
+
+    Private Sub chbgeocylvol_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chbgeocylvol.CheckedChanged
+        If chbgeocylvol.Checked Then
+            geocylmode = "volume"
+            chbgeocylare.Checked = False
+        End If
+        btngeocylsolve.Enabled = chbgeocylare.Checked Or chbgeocylvol.Checked
+    End Sub
+
+    Private Sub btngeocylsolve_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btngeocylsolve.Click
+        If geocylmode = "area" Then
+            geocylradius = txtgeocylradius.Text
+            geocylheight = txtgeocylheight.Text
+        Else
+            geocylradius = txtgeocylradius2.Text
+            geocylheight = txtgeocylheight2.Text
+        End If
+        geocylanswer = objgeo.cylindar(geocylradius, geocylheight, geocylmode)
+        txtgeocylanswer.Text = geocylanswer
+    End Sub
+
+    Private Sub chbgeorecare_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chbgeorecare.CheckedChanged
+        If chbgeorecare.Checked Then
+            georecmode = "Area"
+            chbgeorecper.Checked = False
+        End If
+        btngeorecsolve.Enabled = chbgeorecare.Checked Or chbgeorecper.Checked
+    End Sub
+
+    Private Sub chbgeorecper_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chbgeorecper.CheckedChanged
+        If chbgeorecper.Checked Then
+            georecmode = "Perimeter"
+            chbgeorecare.Checked = False
+        End If
+        btngeorecsolve.Enabled = chbgeorecare.Checked Or chbgeorecper.Checked
+    End Sub
+
+    Private Sub btngeorecsolve_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btngeorecsolve.Click
+        georecarelength = txtgeorecarelength.Text
+        georecarewidth = txtgeorecarewidth.Text
+        georecperlength = txtgeorecperlength.Text
+        georecperwidth = txtgeorecperwidth.Text
+        georecanswer = objgeo.rectangle(georecarelength, georecarewidth, georecperlength, georecperwidth, georecmode)
+        txtgeorecanswer.Text = georecanswer
+    End Sub
 End Class

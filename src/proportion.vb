@@ -2,10 +2,9 @@ Public Class proportion
     Dim prpanswer As String
     ''' <summary>
     ''' "a" marks the unknown term, and the first field holding it is solved by cross-multiplying.
-    ''' Val reads only a leading number, so other text counts as 0. The answer is converted to
-    ''' Integer on return, so fractions are rounded.
+    ''' Val reads only a leading number, so other text counts as 0.
     ''' </summary>
-    Public Function a(ByVal prpnumtopleft As String, ByVal prpnumtopright As String, ByVal prpnumbotleft As String, ByVal prpnumbotright As String) As Integer
+    Public Function a(ByVal prpnumtopleft As String, ByVal prpnumtopright As String, ByVal prpnumbotleft As String, ByVal prpnumbotright As String) As String
         If prpnumbotleft = "a" Then
             ' For example, 2:3 = a:6 gives 2 * 6 / 3 = 4.
             prpanswer = (Val(prpnumtopleft) * Val(prpnumbotright)) / Val(prpnumtopright)
@@ -18,7 +17,7 @@ Public Class proportion
         Else
             MsgBox("This program requires that all values must be filled out in order to calculate proportions", MsgBoxStyle.Information)
         End If
-        ' With no "a", this returns the previous call's answer, or 0 on the first call.
+        ' With no "a", this returns the previous call's answer, or Nothing on the first call.
         Return prpanswer
     End Function
 End Class
