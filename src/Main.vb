@@ -360,4 +360,212 @@ Partial Public Class Main
         georecanswer = objgeo.rectangle(georecarelength, georecarewidth, georecperlength, georecperwidth, georecmode)
         txtgeorecanswer.Text = georecanswer
     End Sub
+
+    ' Menus
+    Private Sub ExitToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExitToolStripMenuItem.Click
+        Me.Close()
+    End Sub
+
+    Private Sub ClearAllToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ClearAllToolStripMenuItem.Click
+        ToolStripButton1_Click(sender, e)
+        ToolStripButton2_Click(sender, e)
+        prcbtnclear_Click(sender, e)
+        pytbtnclear_Click(sender, e)
+        ' The Geo tab has no clear button of its own.
+        txtgeocneheight.Text = ""
+        txtgeocneradius.Text = ""
+        txtgeocneanswer.Text = "Answer"
+        txtgeocylradius.Text = ""
+        txtgeocylheight.Text = ""
+        txtgeocylradius2.Text = ""
+        txtgeocylheight2.Text = ""
+        txtgeocylanswer.Text = "Answer"
+        txtgeorecarelength.Text = ""
+        txtgeorecarewidth.Text = ""
+        txtgeorecperlength.Text = ""
+        txtgeorecperwidth.Text = ""
+        txtgeorecanswer.Text = "Answer"
+    End Sub
+
+    Private Sub MToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MToolStripMenuItem.Click
+        mprpnumbotright = prpnumbotright
+        mprpnumbotleft = prpnumbotleft
+        mprpnumtopright = prpnumtopright
+        mprpnumtopleft = prpnumtopleft
+        mprpanswer = prpanswer
+        mfrcnumbotleft = frcnumbotleft
+        mfrcnumbotright = frcnumbotright
+        mfrcnumtopleft = frcnumtopleft
+        mfrcnumtopright = frcnumtopright
+        mfrcoperation = frcoperation
+        mfrcanswer = frcanswer
+        mprcmethonenumbone = prcmethonenumbone
+        mprcmethonenumbtwo = prcmethonenumbtwo
+        mprcmethtwonumbone = prcmethtwonumbone
+        mprcmethtwonumbtwo = prcmethtwonumbtwo
+        mprcanswer = prcanswer
+        mprcmeth = prcmeth
+        mpythvara = pythvara
+        mpythvarb = pythvarb
+        mpythvarc = pythvarc
+        mpythvara2 = pythvara2
+        mpythvarb2 = pythvarb2
+        mpythvarc2 = pythvarc2
+        mpythanswer = pythanswer
+        mgeorecperwidth = georecperwidth
+        mgeorecperlength = georecperlength
+        mgeorecarelength = georecarelength
+        mgeorecarewidth = georecarewidth
+        mgeocylradius = geocylradius
+        mgeocylheight = geocylheight
+        mgeocneheight = geocneheight
+        mgeocneradius = geocneradius
+        mgeorecmode = georecmode
+        mgeocylmode = geocylmode
+        mgeocneanswer = geocneanswer
+        mgeorecanswer = georecanswer
+        mgeocylanswer = geocylanswer
+    End Sub
+
+    Private Sub MToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MToolStripMenuItem1.Click
+        mprpnumbotright = Nothing
+        mprpnumbotleft = Nothing
+        mprpnumtopright = Nothing
+        mprpnumtopleft = Nothing
+        mprpanswer = Nothing
+        mfrcnumbotleft = Nothing
+        mfrcnumbotright = Nothing
+        mfrcnumtopleft = Nothing
+        mfrcnumtopright = Nothing
+        mfrcoperation = Nothing
+        mfrcanswer = Nothing
+        mprcmethonenumbone = Nothing
+        mprcmethonenumbtwo = Nothing
+        mprcmethtwonumbone = Nothing
+        mprcmethtwonumbtwo = Nothing
+        mprcanswer = Nothing
+        mprcmeth = 0
+        mpythvara = Nothing
+        mpythvarb = Nothing
+        mpythvarc = Nothing
+        mpythvara2 = Nothing
+        mpythvarb2 = Nothing
+        mpythvarc2 = Nothing
+        mpythanswer = Nothing
+        mgeorecperwidth = Nothing
+        mgeorecperlength = Nothing
+        mgeorecarelength = Nothing
+        mgeorecarewidth = Nothing
+        mgeocylradius = Nothing
+        mgeocylheight = Nothing
+        mgeocneheight = Nothing
+        mgeocneradius = Nothing
+        mgeorecmode = Nothing
+        mgeocylmode = Nothing
+        mgeocneanswer = Nothing
+        mgeorecanswer = Nothing
+        mgeocylanswer = Nothing
+    End Sub
+
+    Private Sub MemoryRecallToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MemoryRecallToolStripMenuItem.Click
+        prpnumbotright = mprpnumbotright
+        prpnumbotleft = mprpnumbotleft
+        prpnumtopright = mprpnumtopright
+        prpnumtopleft = mprpnumtopleft
+        prpanswer = mprpanswer
+        frcnumbotleft = mfrcnumbotleft
+        frcnumbotright = mfrcnumbotright
+        frcnumtopleft = mfrcnumtopleft
+        frcnumtopright = mfrcnumtopright
+        frcoperation = mfrcoperation
+        frcanswer = mfrcanswer
+        prcmethonenumbone = mprcmethonenumbone
+        prcmethonenumbtwo = mprcmethonenumbtwo
+        prcmethtwonumbone = mprcmethtwonumbone
+        prcmethtwonumbtwo = mprcmethtwonumbtwo
+        prcanswer = mprcanswer
+        prcmeth = mprcmeth
+        pythvara = mpythvara
+        pythvarb = mpythvarb
+        pythvarc = mpythvarc
+        pythvara2 = mpythvara2
+        pythvarb2 = mpythvarb2
+        pythvarc2 = mpythvarc2
+        pythanswer = mpythanswer
+        georecperwidth = mgeorecperwidth
+        georecperlength = mgeorecperlength
+        georecarelength = mgeorecarelength
+        georecarewidth = mgeorecarewidth
+        geocylradius = mgeocylradius
+        geocylheight = mgeocylheight
+        geocneheight = mgeocneheight
+        geocneradius = mgeocneradius
+        georecmode = mgeorecmode
+        geocylmode = mgeocylmode
+        geocneanswer = mgeocneanswer
+        georecanswer = mgeorecanswer
+        geocylanswer = mgeocylanswer
+
+        prptxtbotright.Text = prpnumbotright
+        prptxtbotleft.Text = prpnumbotleft
+        prptxttopright.Text = prpnumtopright
+        prptxttopleft.Text = prpnumtopleft
+        prptxtanswer.Text = prpanswer
+        frctxtbotleft.Text = frcnumbotleft
+        frctxtbotright.Text = frcnumbotright
+        frctxttopleft.Text = frcnumtopleft
+        frctxttopright.Text = frcnumtopright
+        frccmbobxop.Text = frcoperation
+        frctxtanswer.Text = frcanswer
+        prctxtmethonenumbone.Text = prcmethonenumbone
+        prctxtmethonebumbtwo.Text = prcmethonenumbtwo
+        prctxtmethtwonumbone.Text = prcmethtwonumbone
+        prctxtmethtwonumbtwo.Text = prcmethtwonumbtwo
+        prctxtanswer.Text = prcanswer
+        pyttxta.Text = pythvara
+        pyttxtb.Text = pythvarb
+        pyttxtc.Text = pythvarc
+        pyttxta2.Text = pythvara2
+        pyttxtb2.Text = pythvarb2
+        pyttxtc2.Text = pythvarc2
+        pyttxtanswer.Text = pythanswer
+        txtgeorecperwidth.Text = georecperwidth
+        txtgeorecperlength.Text = georecperlength
+        txtgeorecarelength.Text = georecarelength
+        txtgeorecarewidth.Text = georecarewidth
+        chbgeorecare.Checked = georecmode = "Area"
+        chbgeorecper.Checked = georecmode = "Perimeter"
+        txtgeorecanswer.Text = georecanswer
+        ' The cylinder's values go back to the boxes that btngeocylsolve read them from.
+        If geocylmode = "area" Then
+            txtgeocylradius.Text = geocylradius
+            txtgeocylheight.Text = geocylheight
+        Else
+            txtgeocylradius2.Text = geocylradius
+            txtgeocylheight2.Text = geocylheight
+        End If
+        chbgeocylare.Checked = geocylmode = "area"
+        chbgeocylvol.Checked = geocylmode = "volume"
+        txtgeocylanswer.Text = geocylanswer
+        txtgeocneheight.Text = geocneheight
+        txtgeocneradius.Text = geocneradius
+        txtgeocneanswer.Text = geocneanswer
+    End Sub
+
+    Private Sub CointFlipToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CointFlipToolStripMenuItem.Click
+        Probcoin.Show()
+    End Sub
+
+    Private Sub LicenseToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LicenseToolStripMenuItem.Click
+        License.Show()
+    End Sub
+
+    Private Sub AboutToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AboutToolStripMenuItem1.Click
+        MsgBox(My.Application.Info.Title & " " & My.Application.Info.Version.ToString, MsgBoxStyle.Information)
+    End Sub
+
+    Private Sub ProjectPageToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ProjectPageToolStripMenuItem.Click
+        ' Opens the default browser on the project's page.
+        System.Diagnostics.Process.Start("https://www.example.org/")
+    End Sub
 End Class

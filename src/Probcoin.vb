@@ -105,7 +105,7 @@ Public Class Probcoin
     End Sub
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
-        ' The displayed count keeps its old value until the next flip, which then shows 1.
         totaltosses = 0
+        TextBox12.Text = totaltosses
     End Sub
 End Class
