@@ -37,14 +37,14 @@ Public Class MenuTests
             form.Show()
             form.CointFlipToolStripMenuItem.PerformClick()
             Using coins = Application.OpenForms.OfType(Of Global.Math.Probcoin).Single()
-                Dim flip = coins.Controls.Find("Button1", False)(0)
-                DirectCast(flip, Button).PerformClick()
-                Dim faces = Enumerable.Range(1, 10).Select(Function(i) coins.Controls.Find("TextBox" & i, False)(0).Text).ToArray()
+                coins.Button1.PerformClick()
+                Dim faces = {coins.TextBox1.Text, coins.TextBox2.Text, coins.TextBox3.Text, coins.TextBox4.Text, coins.TextBox5.Text,
+                             coins.TextBox6.Text, coins.TextBox7.Text, coins.TextBox8.Text, coins.TextBox9.Text, coins.TextBox10.Text}
                 Assert.All(faces, Sub(face) Assert.Contains(face, {"1", "2"}))
-                Assert.Equal(faces.Count(Function(face) face = "1").ToString, coins.Controls.Find("TextBox11", False)(0).Text)
-                Assert.Equal("1", coins.Controls.Find("TextBox12", False)(0).Text)
-                DirectCast(coins.Controls.Find("Button2", False)(0), Button).PerformClick()
-                Assert.Equal("0", coins.Controls.Find("TextBox12", False)(0).Text)
+                Assert.Equal(faces.Count(Function(face) face = "1").ToString, coins.TextBox11.Text)
+                Assert.Equal("1", coins.TextBox12.Text)
+                coins.Button2.PerformClick()
+                Assert.Equal("0", coins.TextBox12.Text)
             End Using
         End Using
     End Sub
