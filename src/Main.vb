@@ -308,7 +308,7 @@ Partial Public Class Main
         txtgeocneanswer.Text = geocneanswer
     End Sub
 
-    Private Sub chbgeocylare_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chbgeocylare.CheckedChanged
+    Private Sub chbgeocylare_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chbgeocylare.Click
         If chbgeocylare.Checked Then
             geocylmode = "area"
             chbgeocylvol.Checked = False
@@ -316,7 +316,7 @@ Partial Public Class Main
         btngeocylsolve.Enabled = chbgeocylare.Checked Or chbgeocylvol.Checked
     End Sub
 
-    Private Sub chbgeocylvol_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chbgeocylvol.CheckedChanged
+    Private Sub chbgeocylvol_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chbgeocylvol.Click
         If chbgeocylvol.Checked Then
             geocylmode = "volume"
             chbgeocylare.Checked = False
@@ -336,7 +336,7 @@ Partial Public Class Main
         txtgeocylanswer.Text = geocylanswer
     End Sub
 
-    Private Sub chbgeorecare_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chbgeorecare.CheckedChanged
+    Private Sub chbgeorecare_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chbgeorecare.Click
         If chbgeorecare.Checked Then
             georecmode = "Area"
             chbgeorecper.Checked = False
@@ -344,7 +344,7 @@ Partial Public Class Main
         btngeorecsolve.Enabled = chbgeorecare.Checked Or chbgeorecper.Checked
     End Sub
 
-    Private Sub chbgeorecper_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chbgeorecper.CheckedChanged
+    Private Sub chbgeorecper_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chbgeorecper.Click
         If chbgeorecper.Checked Then
             georecmode = "Perimeter"
             chbgeorecare.Checked = False
@@ -535,6 +535,7 @@ Partial Public Class Main
         txtgeorecarewidth.Text = georecarewidth
         chbgeorecare.Checked = georecmode = "Area"
         chbgeorecper.Checked = georecmode = "Perimeter"
+        btngeorecsolve.Enabled = chbgeorecare.Checked Or chbgeorecper.Checked
         txtgeorecanswer.Text = georecanswer
         ' The cylinder's values go back to the boxes that btngeocylsolve read them from.
         If geocylmode = "area" Then
@@ -546,6 +547,7 @@ Partial Public Class Main
         End If
         chbgeocylare.Checked = geocylmode = "area"
         chbgeocylvol.Checked = geocylmode = "volume"
+        btngeocylsolve.Enabled = chbgeocylare.Checked Or chbgeocylvol.Checked
         txtgeocylanswer.Text = geocylanswer
         txtgeocneheight.Text = geocneheight
         txtgeocneradius.Text = geocneradius

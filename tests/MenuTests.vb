@@ -13,18 +13,19 @@ Public Class MenuTests
             form.TabControl2.SelectedTab = form.TabPage12
             form.txtgeocylradius2.Text = "1"
             form.txtgeocylheight2.Text = "2"
-            form.chbgeocylvol.Checked = True
+            Mouse.Click(form.chbgeocylvol)
             form.btngeocylsolve.PerformClick()
             Dim solved = {form.prptxttopleft.Text, form.prptxtbotleft.Text, form.prptxttopright.Text, form.prptxtbotright.Text,
                           form.prptxtanswer.Text, form.txtgeocylradius2.Text, form.txtgeocylheight2.Text, form.txtgeocylanswer.Text}
             form.MToolStripMenuItem.PerformClick()
             form.ClearAllToolStripMenuItem.PerformClick()
             Assert.Equal({"", "Answer", "", "Answer"}, {form.prptxttopleft.Text, form.prptxtanswer.Text, form.txtgeocylradius2.Text, form.txtgeocylanswer.Text})
-            form.chbgeocylvol.Checked = False
+            Mouse.Click(form.chbgeocylvol)
             form.MemoryRecallToolStripMenuItem.PerformClick()
             Assert.Equal(solved, {form.prptxttopleft.Text, form.prptxtbotleft.Text, form.prptxttopright.Text, form.prptxtbotright.Text,
                                   form.prptxtanswer.Text, form.txtgeocylradius2.Text, form.txtgeocylheight2.Text, form.txtgeocylanswer.Text})
             Assert.True(form.chbgeocylvol.Checked)
+            Assert.True(form.btngeocylsolve.Enabled)
             form.MToolStripMenuItem1.PerformClick()
             form.MemoryRecallToolStripMenuItem.PerformClick()
             Assert.Equal({"", "", "", ""}, {form.prptxttopleft.Text, form.prptxtanswer.Text, form.txtgeocylradius2.Text, form.txtgeocylanswer.Text})

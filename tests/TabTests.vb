@@ -92,14 +92,14 @@ Public Class TabTests
             form.txtgeocylheight.Text = "1"
             form.txtgeocylradius2.Text = "2"
             form.txtgeocylheight2.Text = "3"
-            form.chbgeocylare.Checked = True
+            Mouse.Click(form.chbgeocylare)
             form.btngeocylsolve.PerformClick()
             Assert.Equal(4 * System.Math.PI, CDbl(form.txtgeocylanswer.Text), 6)
-            form.chbgeocylvol.Checked = True
+            Mouse.Click(form.chbgeocylvol)
             Assert.False(form.chbgeocylare.Checked)
             form.btngeocylsolve.PerformClick()
             Assert.Equal(12 * System.Math.PI, CDbl(form.txtgeocylanswer.Text), 6)
-            form.chbgeocylvol.Checked = False
+            Mouse.Click(form.chbgeocylvol)
             Assert.False(form.btngeocylsolve.Enabled)
         End Using
     End Sub
@@ -115,13 +115,20 @@ Public Class TabTests
             form.txtgeorecarewidth.Text = "4"
             form.txtgeorecperlength.Text = "5"
             form.txtgeorecperwidth.Text = "6"
-            form.chbgeorecper.Checked = True
+            Mouse.Click(form.chbgeorecper)
             form.btngeorecsolve.PerformClick()
             Assert.Equal("22", form.txtgeorecanswer.Text)
-            form.chbgeorecare.Checked = True
+            Mouse.Click(form.chbgeorecare)
             Assert.False(form.chbgeorecper.Checked)
             form.btngeorecsolve.PerformClick()
             Assert.Equal("12", form.txtgeorecanswer.Text)
         End Using
     End Sub
 End Class
+
+' A mouse click on a check box: its protected OnClick turns Checked over and raises Click.
+Module Mouse
+    Sub Click(box As CheckBox)
+        GetType(CheckBox).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(box, {EventArgs.Empty})
+    End Sub
+End Module
