@@ -20,6 +20,7 @@ Public Class Fractions
             frcanswer = (Val(frcnumtopleft) / Val(frcnumbotleft)) - (Val(frcnumtopright) / Val(frcnumbotright))
         Else
             MsgBox("Please enter an operation.", MsgBoxStyle.Information)
+            frcanswer = "Answer"
         End If
         Return frcanswer
     End Function

@@ -12,6 +12,7 @@ Public Class Percent
                 prcanswer = (Val(prcmethtwonumbone)) / 100 * Val(prcmethtwonumbtwo)
             ElseIf Not prcmeth = 1 And Not prcmeth = 2 Then
                 MsgBox("Sorry,(chr(13)) there was an unhandled exception.", MsgBoxStyle.Information)
+                prcanswer = "Answer"
             End If
             Return prcanswer
         Catch

@@ -89,8 +89,7 @@ Public Class Probcoin
 
         End Try
         Try
-            ' The running heads total lives only in this textbox and is never cleared by the reset
-            ' button.
+            ' The running heads total lives only in this textbox, and the reset button clears it.
             txtprobcointotalheads.Text = Val(txtprobcointotalheads.Text) + Val(TextBox11.Text)
         Catch
 
@@ -107,5 +106,6 @@ Public Class Probcoin
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         totaltosses = 0
         TextBox12.Text = totaltosses
+        txtprobcointotalheads.Text = 0
     End Sub
 End Class

@@ -16,8 +16,8 @@ Public Class proportion
             prpanswer = (Val(prpnumtopleft) * Val(prpnumbotright)) / Val(prpnumbotleft)
         Else
             MsgBox("This program requires that all values must be filled out in order to calculate proportions", MsgBoxStyle.Information)
+            prpanswer = "Answer"
         End If
-        ' With no "a", this returns the previous call's answer, or Nothing on the first call.
         Return prpanswer
     End Function
 End Class
@@ -26,7 +26,7 @@ Public Class Pythagoreantheorem
     Dim workingnum As String
     ''' <summary>
     ''' "x" marks the unknown, checked as a, b, c, then the squared fields. With no "x", the
-    ''' previous answer is returned.
+    ''' text "Answer" is returned.
     ''' </summary>
     Public Function Pythagoras(ByVal pythvara As String, ByVal pythvarb As String, ByVal pythvarc As String, ByVal pythvara2 As String, ByVal pythvarb2 As String, ByVal pythvarc2 As String) As String
         If pythvara = "x" Then
@@ -68,6 +68,8 @@ Public Class Pythagoreantheorem
             'The below is for if any one of them when squared is unknown.
             workingnum = Val(pythvara2) + Val(pythvarb2)
             pytanswer = workingnum & "(or " & System.Math.Sqrt(workingnum) & ")"
+        Else
+            pytanswer = "Answer"
         End If
         Return pytanswer
     End Function

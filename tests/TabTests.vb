@@ -11,6 +11,9 @@ Public Class TabTests
             form.prpbtnsolve.PerformClick()
             Assert.Equal("a", form.prptxttopright.Text)
             Assert.Equal(10 / 3, CDbl(form.prptxtanswer.Text), 6)
+            form.prptxtbotleft.Text = ""
+            form.prpbtnsolve.PerformClick()
+            Assert.Equal(Double.PositiveInfinity.ToString, form.prptxtanswer.Text)
             form.ToolStripButton1.PerformClick()
             Assert.Equal({"", "", "", "", "Answer"}, {form.prptxttopleft.Text, form.prptxttopright.Text,
                          form.prptxtbotleft.Text, form.prptxtbotright.Text, form.prptxtanswer.Text})
