@@ -211,7 +211,7 @@ Partial Public Class Main
         prpnumtopright = prptxttopright.Text
         prpnumbotleft = prptxtbotleft.Text
         prpnumbotright = prptxtbotright.Text
-        prpanswer = objprop.a(prpnumtopleft, prpnumtopright, prpnumbotleft, prpnumbotright)
+        prpanswer = objprop.proportion(prpnumtopleft, prpnumtopright, prpnumbotleft, prpnumbotright)
         prptxtanswer.Text = prpanswer
     End Sub
 

@@ -4,7 +4,7 @@ Public Class proportion
     ''' "a" marks the unknown term, and the first field holding it is solved by cross-multiplying.
     ''' Val reads only a leading number, so other text counts as 0.
     ''' </summary>
-    Public Function a(ByVal prpnumtopleft As String, ByVal prpnumtopright As String, ByVal prpnumbotleft As String, ByVal prpnumbotright As String) As String
+    Public Function proportion(ByVal prpnumtopleft As String, ByVal prpnumtopright As String, ByVal prpnumbotleft As String, ByVal prpnumbotright As String) As String
         If prpnumbotleft = "a" Then
             ' For example, 2:3 = a:6 gives 2 * 6 / 3 = 4.
             prpanswer = (Val(prpnumtopleft) * Val(prpnumbotright)) / Val(prpnumtopright)

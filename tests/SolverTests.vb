@@ -5,7 +5,7 @@ Public Class SolverTests
     <InlineData("2", "3", "a", "6", 4.0)>
     <InlineData("2", "3", "4", "a", 6.0)>
     Public Sub ProportionSolvesEachUnknownPosition(topleft As String, topright As String, botleft As String, botright As String, expected As Double)
-        Assert.Equal(expected, CDbl(New Global.Math.proportion().a(topleft, topright, botleft, botright)))
+        Assert.Equal(expected, CDbl(New Global.Math.proportion().proportion(topleft, topright, botleft, botright)))
     End Sub
 
     <Theory>
